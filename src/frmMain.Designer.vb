@@ -122,7 +122,7 @@ Partial Class frmMain
         Me.lblKurs.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblKurs.Location = New System.Drawing.Point(32, 16)
         Me.lblKurs.Name = "lblKurs"
-        Me.lblKurs.Size = New System.Drawing.Size(128, 23)
+        Me.lblKurs.Size = New System.Drawing.Size(128, 28)
         Me.lblKurs.TabIndex = 0
         Me.lblKurs.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
