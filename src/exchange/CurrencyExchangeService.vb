@@ -6,8 +6,15 @@ Namespace exchange
     Public Class CurrencyExchangeService
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
 
+        Shared ReadOnly serviceUrl As String
+
+        'Read before the first client is made: under Mono, making one hides appSettings from then on.
+        Shared Sub New()
+            serviceUrl = System.Configuration.ConfigurationManager.AppSettings("CurrencyExchangeService")
+        End Sub
+
         Public Sub New()
-            Url = System.Configuration.ConfigurationManager.AppSettings("CurrencyExchangeService")
+            Url = serviceUrl
         End Sub
 
         'Rate of country2's currency for one unit of country1's.
