@@ -18,7 +18,7 @@ Public Class frmSettings
         'ShowExangeRateInTitle (true or false)
         'opacity
 
-        Dim objFS As New IO.FileStream(filepath, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite, IO.FileShare.None) 'Creates a new file stream object and passes the filepath of the settings file: 
+        Dim objFS As New IO.FileStream(filepath, IO.FileMode.Create, IO.FileAccess.ReadWrite, IO.FileShare.None) 'Creates a new file stream object and passes the filepath of the settings file: 
         Dim objSW As New IO.StreamWriter(objFS)
         objSW.WriteLine(cmbCountry1.Text) 'First goes the country on the left
         objSW.WriteLine(cmbCountry2.Text) 'Second goes the country on the right
