@@ -4,8 +4,6 @@
 'CurrencyExchangeService, e.g. mono ExchangeService.exe http://localhost:8080/CurrencyExchangeService/
 Public Module ExchangeService
 
-    Const soapNamespace As String = "http://schemas.xmlsoap.org/soap/envelope/"
-
     Sub Main(ByVal args As String())
         Start(args(0))
         Console.WriteLine("Listening on " & args(0))
@@ -50,8 +48,8 @@ Public Module ExchangeService
                 context.Response.StatusCode = 500
                 body = "<soap:Fault><faultcode>soap:Client</faultcode><faultstring>Unknown country</faultstring></soap:Fault>"
             End If
-            Dim answer As Byte() = Text.Encoding.UTF8.GetBytes("<?xml version=""1.0"" encoding=""utf-8""?><soap:Envelope xmlns:soap=""" & _
-                soapNamespace & """><soap:Body>" & body & "</soap:Body></soap:Envelope>")
+            Dim answer As Byte() = Text.Encoding.UTF8.GetBytes("<?xml version=""1.0"" encoding=""utf-8""?>" & _
+                "<soap:Envelope xmlns:soap=""http://schemas.xmlsoap.org/soap/envelope/""><soap:Body>" & body & "</soap:Body></soap:Envelope>")
             context.Response.ContentType = "text/xml; charset=utf-8"
             context.Response.OutputStream.Write(answer, 0, answer.Length)
             context.Response.Close()
