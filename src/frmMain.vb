@@ -139,6 +139,8 @@ Public Class frmMain
         End If
         If strUpdateFrequence = "Never" Then
             tmrUpdate.Enabled = False
+        Else
+            tmrUpdate.Enabled = True
         End If
         'set transparence
         Dim transparent As Integer = reader.ReadLine
@@ -155,6 +157,7 @@ Public Class frmMain
                 lblUpdate.Text = "Last updated: " & Date.Now
             Catch ex As Exception
                 lblUpdate.Text = "Connection failed"
+                rate = 0
             End Try
             lblKurs.Text = rate
         End If

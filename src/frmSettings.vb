@@ -44,27 +44,27 @@ Public Class frmSettings
         Dim strFrequency As String 'Holds the update frequency (strFrequency)
         Dim blnShowInTitle As Boolean 'Holds whether the exchange rate is to be shown in the title bar (blnShowInTitle)
         ' The settings file must already exist, or this constructor throws.
-        Dim objFile As IO.StreamReader = New IO.StreamReader(filepath)
-        Dim strRead As String = objFile.ReadLine 'First line is the country on the left: 
-        cmbCountry1.Text = strRead
-        Dim strRead2 As String = objFile.ReadLine 'Second country - on the right
-        cmbCountry2.Text = strRead2
-        strFrequency = objFile.ReadLine
-        ' Lines must be read in the same order Save writes them: country 1, country 2, frequency,
-        ' show-in-title, opacity. CBool accepts the "True" or "False" that Save writes.
-        blnShowInTitle = CBool(objFile.ReadLine)
-        If strFrequency = "5 mins" Then rad5mins.Checked = True
-        If strFrequency = "10 mins" Then rad10mins.Checked = True
-        If strFrequency = "30 mins" Then rad30mins.Checked = True
-        If strFrequency = "1 hour" Then rad1hour.Checked = True
-        If strFrequency = "5 hours" Then rad5hours.Checked = True
-        If strFrequency = "Never" Then radNever.Checked = True
-        If blnShowInTitle = True Then chkShowInTitle.Checked = True
-        ' TrackBar1 accepts only 10 to 100, so a stored opacity outside that range throws when
-        ' assigned.
-        intOpacity = CInt(objFile.ReadLine)
-        TrackBar1.Value = intOpacity
-        objFile.Close() 'Closes the file
+        Using objFile As IO.StreamReader = New IO.StreamReader(filepath)
+            Dim strRead As String = objFile.ReadLine 'First line is the country on the left: 
+            cmbCountry1.Text = strRead
+            Dim strRead2 As String = objFile.ReadLine 'Second country - on the right
+            cmbCountry2.Text = strRead2
+            strFrequency = objFile.ReadLine
+            ' Lines must be read in the same order Save writes them: country 1, country 2, frequency,
+            ' show-in-title, opacity. CBool accepts the "True" or "False" that Save writes.
+            blnShowInTitle = CBool(objFile.ReadLine)
+            If strFrequency = "5 mins" Then rad5mins.Checked = True
+            If strFrequency = "10 mins" Then rad10mins.Checked = True
+            If strFrequency = "30 mins" Then rad30mins.Checked = True
+            If strFrequency = "1 hour" Then rad1hour.Checked = True
+            If strFrequency = "5 hours" Then rad5hours.Checked = True
+            If strFrequency = "Never" Then radNever.Checked = True
+            If blnShowInTitle = True Then chkShowInTitle.Checked = True
+            ' TrackBar1 accepts only 10 to 100, so a stored opacity outside that range throws when
+            ' assigned.
+            intOpacity = CInt(objFile.ReadLine)
+            TrackBar1.Value = intOpacity
+        End Using 'Closes the file
 
     End Sub
 

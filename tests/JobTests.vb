@@ -133,17 +133,25 @@ Public Class JobTests
     <Fact>
     Sub FocusAppliesChangedSettings()
         Using main As frmMain = Started("USA", "Great britain", "10 mins", "False", "100")
+            Dim refocus As Action = Sub()
+                                        Using other As New Form
+                                            other.Show()
+                                            WaitFor(Function() Form.ActiveForm Is other)
+                                        End Using
+                                        main.Activate()
+                                    End Sub
             WriteSettings("USA", "Japan", "Never", "True", "50")
-            Using other As New Form
-                other.Show()
-                WaitFor(Function() Form.ActiveForm Is other)
-            End Using
-            main.Activate()
+            refocus()
             Assert.True(WaitFor(Function() main.lblKurs.Text = "150"))
             Assert.Equal("Japan", main.lblDisplayCur2.Text)
             Assert.StartsWith("150 ", main.Text)
             Assert.False(main.tmrUpdate.Enabled)
             Assert.Equal(0.5, main.Opacity, 2)
+            'Leaving Never starts the automatic updates again.
+            WriteSettings("USA", "Japan", "5 mins", "True", "50")
+            refocus()
+            Assert.True(WaitFor(Function() main.tmrUpdate.Enabled))
+            Assert.Equal(300000, main.tmrUpdate.Interval)
         End Using
     End Sub
 

@@ -1,6 +1,6 @@
 'Stand-in for the currency-exchange SOAP 1.1 web service: answers getRate(country1, country2)
 'with country2's rate divided by country1's, both from the table in rates.txt, and a SOAP fault
-'for a country the table lacks. Start it with the address of the program's setting
+'for a country the table lacks or a request without one. Start it with the address of the program's setting
 'CurrencyExchangeService, e.g. mono ExchangeService.exe http://localhost:8080/CurrencyExchangeService/
 Public Module ExchangeService
 
@@ -38,8 +38,8 @@ Public Module ExchangeService
             End Try
             Dim request As New Xml.XmlDocument
             request.Load(context.Request.InputStream)
-            Dim country1 As String = request.SelectSingleNode("//*[local-name()='country1']").InnerText
-            Dim country2 As String = request.SelectSingleNode("//*[local-name()='country2']").InnerText
+            Dim country1 As String = If(request.SelectSingleNode("//*[local-name()='country1']")?.InnerText, "")
+            Dim country2 As String = If(request.SelectSingleNode("//*[local-name()='country2']")?.InnerText, "")
             Dim body As String
             If rates.ContainsKey(country1) And rates.ContainsKey(country2) Then
                 body = "<getRateResponse xmlns=""urn:xmethods-CurrencyExchange""><getRateResult>" & _
