@@ -45,10 +45,8 @@ Public Class frmSettings
         Dim blnShowInTitle As Boolean 'Holds whether the exchange rate is to be shown in the title bar (blnShowInTitle)
         ' The settings file must already exist, or this constructor throws.
         Using objFile As IO.StreamReader = New IO.StreamReader(filepath)
-            Dim strRead As String = objFile.ReadLine 'First line is the country on the left: 
-            cmbCountry1.Text = strRead
-            Dim strRead2 As String = objFile.ReadLine 'Second country - on the right
-            cmbCountry2.Text = strRead2
+            cmbCountry1.Text = objFile.ReadLine 'First line is the country on the left: 
+            cmbCountry2.Text = objFile.ReadLine 'Second country - on the right
             strFrequency = objFile.ReadLine
             ' Lines must be read in the same order Save writes them: country 1, country 2, frequency,
             ' show-in-title, opacity. CBool accepts the "True" or "False" that Save writes.
